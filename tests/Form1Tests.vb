@@ -1,6 +1,3 @@
-Imports System.Windows.Forms
-Imports Xunit
-
 Public Class Form1Tests
     Const Prompt = "إختر اسم الدولة التى ظهر علمها بالأعلى"
     Const ListPrompt = "إختر إحدى الدول"
@@ -42,16 +39,21 @@ Public Class Form1Tests
         Return List.Items(0)
     End Function
 
-    <Fact>
-    Public Sub StartShowsAFlagAndThePrompts()
-        Assert.NotNull(Find(Of PictureBox)("PictureBox1").Image)
+    ' A new flag brings back both prompts, hides both result pictures and silences the player.
+    Private Sub AssertPrompts()
         Assert.Equal(Prompt, Text("Label1"))
         Assert.Equal(ListPrompt, List.Text)
-        Assert.Equal("0", Text("TextBox1"))
-        Assert.Equal("0", Text("TextBox2"))
         Assert.False(Form.Controls("PictureBox2").Visible)
         Assert.False(Form.Controls("PictureBox3").Visible)
         Assert.Equal("", Sound)
+    End Sub
+
+    <Fact>
+    Public Sub StartShowsAFlagAndThePrompts()
+        Assert.NotNull(Find(Of PictureBox)("PictureBox1").Image)
+        AssertPrompts()
+        Assert.Equal("0", Text("TextBox1"))
+        Assert.Equal("0", Text("TextBox2"))
     End Sub
 
     <Fact>
@@ -95,11 +97,7 @@ Public Class Form1Tests
         Click("Button3")
         Assert.Equal(right, Text("TextBox1"))
         Assert.Equal(wrongs, Text("TextBox2"))
-        Assert.Equal(Prompt, Text("Label1"))
-        Assert.Equal(ListPrompt, List.Text)
-        Assert.False(Form.Controls("PictureBox2").Visible)
-        Assert.False(Form.Controls("PictureBox3").Visible)
-        Assert.Equal("", Sound)
+        AssertPrompts()
     End Sub
 
     <Fact>
