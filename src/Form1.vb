@@ -1,7 +1,7 @@
 Public Class Form1
     ''' <summary>
     ''' x holds the index of the chosen name, x1 the index of the shown flag, y the correct tally
-    ''' and z the wrong tally; x starts at 0.
+    ''' and z the wrong tally; x is -1 until a name is picked for the shown flag.
     ''' </summary>
     Dim x, x1, y, z As Integer
 
@@ -15,6 +15,7 @@ Public Class Form1
         PictureBox1.Image = ImageList1.Images.Item(x1)
         Label1.Text = "إختر اسم الدولة التى ظهر علمها بالأعلى"
         ComboBox1.Text = "إختر إحدى الدول"
+        x = -1
         y = 0
         z = 0
         TextBox1.Text = Format(y)
@@ -102,7 +103,9 @@ Public Class Form1
         x1 = CInt(30 * Rnd())
         PictureBox1.Image = ImageList1.Images.Item(x1)
         Label1.Text = "إختر اسم الدولة التى ظهر علمها بالأعلى"
+        ComboBox1.SelectedIndex = -1
         ComboBox1.Text = "إختر إحدى الدول"
+        x = -1
         ' A new game clears both tallies; the next-flag button keeps them.
         y = 0
         z = 0
@@ -143,9 +146,10 @@ Public Class Form1
         x1 = CInt(30 * Rnd())
         PictureBox1.Image = ImageList1.Images.Item(x1)
         Label1.Text = "إختر اسم الدولة التى ظهر علمها بالأعلى"
-        ' Only the prompt text changes here; the last selection's index in x stays until the
-        ' player picks a name again.
+        ' Clears the pick, so a check before a new pick counts as wrong.
+        ComboBox1.SelectedIndex = -1
         ComboBox1.Text = "إختر إحدى الدول"
+        x = -1
         Label1.ForeColor = Color.SeaGreen
         PictureBox2.Hide()
         PictureBox3.Hide()

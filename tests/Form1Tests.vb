@@ -48,6 +48,20 @@ Public Class Form1Tests
         Assert.Equal("", Sound)
     End Sub
 
+    ' After each new flag a check with no pick counts as wrong, and picking the flag's name
+    ' then counts as right, even when it was the last pick too.
+    Private Sub AssertEachNewFlagNeedsAPick(ByVal button As String)
+        For i = 1 To 500
+            Click(button)
+            Dim right = Text("TextBox1")
+            Click("Button2")
+            Assert.Equal(right, Text("TextBox1"))
+            List.SelectedItem = Text("Label1").Substring(Wrong.Length)
+            Click("Button2")
+            Assert.Equal("الإجابة صحيحة", Text("Label1"))
+        Next
+    End Sub
+
     <Fact>
     Public Sub StartShowsAFlagAndThePrompts()
         Assert.NotNull(Find(Of PictureBox)("PictureBox1").Image)
@@ -98,6 +112,7 @@ Public Class Form1Tests
         Assert.Equal(right, Text("TextBox1"))
         Assert.Equal(wrongs, Text("TextBox2"))
         AssertPrompts()
+        AssertEachNewFlagNeedsAPick("Button3")
     End Sub
 
     <Fact>
@@ -106,6 +121,7 @@ Public Class Form1Tests
         Click("Button1")
         Assert.Equal("0", Text("TextBox1"))
         Assert.Equal("0", Text("TextBox2"))
+        AssertEachNewFlagNeedsAPick("Button1")
     End Sub
 
     <Fact>
