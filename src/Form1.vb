@@ -1,9 +1,9 @@
 Public Class Form1
     ''' <summary>
-    ''' x holds the index of the chosen name, x1 the index of the shown flag, y the correct tally
-    ''' and z the wrong tally; x is -1 until a name is picked for the shown flag.
+    ''' The indices of the chosen name and the shown flag, and the right and wrong tallies;
+    ''' chosenIndex is -1 until a name is picked for the shown flag.
     ''' </summary>
-    Dim x, x1, y, z As Integer
+    Dim chosenIndex, flagIndex, rightCount, wrongCount As Integer
 
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -11,15 +11,15 @@ Public Class Form1
         Randomize()
         ' Rnd is in [0,1), so CInt rounds 30*Rnd into 0..30, the ImageList range; 0.99 gives 29.7,
         ' which becomes 30. Indices 0 and 30 come up about half as often as the rest.
-        x1 = CInt(30 * Rnd())
-        PictureBox1.Image = ImageList1.Images.Item(x1)
+        flagIndex = CInt(30 * Rnd())
+        PictureBox1.Image = ImageList1.Images.Item(flagIndex)
         Label1.Text = "إختر اسم الدولة التى ظهر علمها بالأعلى"
         ComboBox1.Text = "إختر إحدى الدول"
-        x = -1
-        y = 0
-        z = 0
-        TextBox1.Text = Format(y)
-        TextBox2.Text = Format(z)
+        chosenIndex = -1
+        rightCount = 0
+        wrongCount = 0
+        TextBox1.Text = Format(rightCount)
+        TextBox2.Text = Format(wrongCount)
         PictureBox2.Hide()
         PictureBox3.Hide()
         AxWindowsMediaPlayer1.URL = ""
@@ -29,88 +29,88 @@ Public Class Form1
 
     ''' <summary>
     ''' The index for each name must match its position in ComboBox1.Items and in ImageList1. Text
-    ''' that matches no name leaves x unchanged.
+    ''' that matches no name leaves chosenIndex unchanged.
     ''' </summary>
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
         If ComboBox1.Text = "أسبانيا" Then
-            x = 0
+            chosenIndex = 0
         ElseIf ComboBox1.Text = "أستراليا" Then
-            x = 1
+            chosenIndex = 1
         ElseIf ComboBox1.Text = "أفريقيا_الجنوبية" Then
-            x = 2
+            chosenIndex = 2
         ElseIf ComboBox1.Text = "الأردن" Then
-            x = 3
+            chosenIndex = 3
         ElseIf ComboBox1.Text = "الإمارات" Then
-            x = 4
+            chosenIndex = 4
         ElseIf ComboBox1.Text = "البرازيل" Then
-            x = 5
+            chosenIndex = 5
         ElseIf ComboBox1.Text = "الجزائر" Then
-            x = 6
+            chosenIndex = 6
         ElseIf ComboBox1.Text = "السودان" Then
-            x = 7
+            chosenIndex = 7
         ElseIf ComboBox1.Text = "الصين" Then
-            x = 8
+            chosenIndex = 8
         ElseIf ComboBox1.Text = "العراق" Then
-            x = 9
+            chosenIndex = 9
         ElseIf ComboBox1.Text = "الكويت" Then
-            x = 10
+            chosenIndex = 10
         ElseIf ComboBox1.Text = "المجر" Then
-            x = 11
+            chosenIndex = 11
         ElseIf ComboBox1.Text = "المغرب" Then
-            x = 12
+            chosenIndex = 12
         ElseIf ComboBox1.Text = "الهند" Then
-            x = 13
+            chosenIndex = 13
         ElseIf ComboBox1.Text = "الولايات_المتحدة" Then
-            x = 14
+            chosenIndex = 14
         ElseIf ComboBox1.Text = "اليابان" Then
-            x = 15
+            chosenIndex = 15
         ElseIf ComboBox1.Text = "اليمن" Then
-            x = 16
+            chosenIndex = 16
         ElseIf ComboBox1.Text = "إيران" Then
-            x = 17
+            chosenIndex = 17
         ElseIf ComboBox1.Text = "أيرلندا" Then
-            x = 18
+            chosenIndex = 18
         ElseIf ComboBox1.Text = "أيسلندا" Then
-            x = 19
+            chosenIndex = 19
         ElseIf ComboBox1.Text = "ايطاليا" Then
-            x = 20
+            chosenIndex = 20
         ElseIf ComboBox1.Text = "تونس" Then
-            x = 21
+            chosenIndex = 21
         ElseIf ComboBox1.Text = "روسيا" Then
-            x = 22
+            chosenIndex = 22
         ElseIf ComboBox1.Text = "سوريا" Then
-            x = 23
+            chosenIndex = 23
         ElseIf ComboBox1.Text = "عمان" Then
-            x = 24
+            chosenIndex = 24
         ElseIf ComboBox1.Text = "فلسطين" Then
-            x = 25
+            chosenIndex = 25
         ElseIf ComboBox1.Text = "قطر" Then
-            x = 26
+            chosenIndex = 26
         ElseIf ComboBox1.Text = "كوريا_الجنوبية" Then
-            x = 27
+            chosenIndex = 27
         ElseIf ComboBox1.Text = "لبنان" Then
-            x = 28
+            chosenIndex = 28
         ElseIf ComboBox1.Text = "ليبريا" Then
-            x = 29
+            chosenIndex = 29
         ElseIf ComboBox1.Text = "مصر" Then
-            x = 30
+            chosenIndex = 30
         End If
     End Sub
 
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Randomize()
-        x1 = CInt(30 * Rnd())
-        PictureBox1.Image = ImageList1.Images.Item(x1)
+        flagIndex = CInt(30 * Rnd())
+        PictureBox1.Image = ImageList1.Images.Item(flagIndex)
         Label1.Text = "إختر اسم الدولة التى ظهر علمها بالأعلى"
         ComboBox1.SelectedIndex = -1
         ComboBox1.Text = "إختر إحدى الدول"
-        x = -1
+        chosenIndex = -1
         ' A new game clears both tallies; the next-flag button keeps them.
-        y = 0
-        z = 0
-        TextBox1.Text = Format(y)
-        TextBox2.Text = Format(z)
+        rightCount = 0
+        wrongCount = 0
+        TextBox1.Text = Format(rightCount)
+        TextBox2.Text = Format(wrongCount)
         Label1.ForeColor = Color.SeaGreen
         PictureBox2.Hide()
         PictureBox3.Hide()
@@ -120,20 +120,20 @@ Public Class Form1
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
 
         ' Both branches show one result picture and hide the other, so at most one is visible.
-        If x1 = x Then
-            y = y + 1
-            TextBox1.Text = Format(y)
+        If flagIndex = chosenIndex Then
+            rightCount = rightCount + 1
+            TextBox1.Text = Format(rightCount)
             Label1.Text = "الإجابة صحيحة"
             Label1.ForeColor = Color.Red
             PictureBox2.Show()
             PictureBox3.Hide()
             AxWindowsMediaPlayer1.URL = "C:\Program Files\Microsoft Office\MEDIA\CAGCAT10\J0214098.WAV"
         Else
-            z = z + 1
-            TextBox2.Text = Format(z)
+            wrongCount = wrongCount + 1
+            TextBox2.Text = Format(wrongCount)
             ' Reads the correct name by the flag's index, so this also relies on Items and
             ' ImageList1 sharing one order.
-            Label1.Text = "الإجابة خاطئة الدولة الصحيحة هى " + ComboBox1.Items.Item(x1)
+            Label1.Text = "الإجابة خاطئة الدولة الصحيحة هى " + ComboBox1.Items.Item(flagIndex)
             Label1.ForeColor = Color.Blue
             PictureBox3.Show()
             PictureBox2.Hide()
@@ -143,13 +143,13 @@ Public Class Form1
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Randomize()
-        x1 = CInt(30 * Rnd())
-        PictureBox1.Image = ImageList1.Images.Item(x1)
+        flagIndex = CInt(30 * Rnd())
+        PictureBox1.Image = ImageList1.Images.Item(flagIndex)
         Label1.Text = "إختر اسم الدولة التى ظهر علمها بالأعلى"
         ' Clears the pick, so a check before a new pick counts as wrong.
         ComboBox1.SelectedIndex = -1
         ComboBox1.Text = "إختر إحدى الدول"
-        x = -1
+        chosenIndex = -1
         Label1.ForeColor = Color.SeaGreen
         PictureBox2.Hide()
         PictureBox3.Hide()
